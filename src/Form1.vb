@@ -12,6 +12,17 @@ Partial Public Class Form1
     Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
     Friend WithEvents Label44 As System.Windows.Forms.Label
     Friend WithEvents Progress2 As System.Windows.Forms.TextBox
+
+    Dim RobotMoving, RobotDriving, DriveDirection As String
+    Dim SafeDecision, AlarmOn As Boolean
+    Dim WaitingTime, BricksOnRobot, Alternator, DriveDistance, BrickInterval As Integer
+    Dim MaxWallLength, MaxWallHeight As Integer
+    Dim AngleToPileA, AngleToPileB, AngleToWall, TwistForWall, TwistForPileA, TwistForPileB As Integer
+    Dim HoldBrick, DropBrick, CardComPort, RobotComPort As Integer
+    Dim Floor1, Floor2, Floor3, Floor4, Floor5, Floor6, Brick1, Brick2, Brick3 As Integer
+    Dim PileADistance, PileBDistance, WallDistance As Integer
+    Dim FrontTouchSensor, RearTouchSensor, LineSensor As Integer
+    Dim Motor1, Motor2, Motor3, Motor4, Motor5, Motor6, Motor7 As SharedFunctions.Motor
 #End Region
 
 

@@ -1,0 +1,2 @@
+Public Class WebBrowser
+End Class
