@@ -495,8 +495,8 @@ Partial Public Class Form1
         TextBox2.Text = CStr(Motor2.CurrentPosition)
         TextBox3.Text = CStr(Motor3.CurrentPosition)
         TextBox4.Text = CStr(Motor4.CurrentPosition)
-        TextBox5.Text = CStr(Motor5.CurrentPosition)
-        TextBox6.Text = CStr(Motor7.CurrentPosition)
+        TextBox5.Text = CStr(Motor7.CurrentPosition)
+        TextBox6.Text = CStr(Motor5.CurrentPosition)
 
 
         CalculateFuzzyVoltage(DriveDistance * 10, ShowMotorSpeed.Text)
