@@ -316,7 +316,7 @@ Partial Public Class Form1
 
     End Sub
     Public Sub grab()
-        ' Pause only sets WaitingTime, and wait() is what blocks here.
+        ' Pause only starts the wait, and wait() is what blocks here.
         Pause(2) 'It's not possible in one timer tick to change the grab system from hold to grab that is why this place is here
         wait()
         ' CurrentPosition is set after the direct send so the next RefreshRobotPosition resends
@@ -718,9 +718,10 @@ Partial Public Class Form1
     End Sub
 
     Public Sub Pause(ByVal WaitFor As Integer)
-        ' This does not block by itself. The caller must follow it with wait(), which repeats
-        ' until WaitingTime is back to zero.
+        ' This does not block by itself. The caller must follow it with wait(), which holds
+        ' until RobotWaiting has counted WaitingTime down to zero and set RobotMoving to "Stopped".
         WaitingTime = WaitFor
+        RobotMoving = "Waiting"
         RobotWaiting.Enabled = True
 
     End Sub
