@@ -22,7 +22,7 @@ Namespace AxMSCommLib
             Set(ByVal value As Boolean)
                 If value Then
                     If Not File.Exists("COM" & CommPort) Then Fail(&H800A1F42)
-                    Port = New FileStream("COM" & CommPort, FileMode.Open, FileAccess.Write)
+                    Port = New FileStream("COM" & CommPort, FileMode.Open, FileAccess.Write, FileShare.Read)
                     If Port.CanSeek Then Port.Seek(0, SeekOrigin.End)
                 Else
                     If Port Is Nothing Then Fail(&H800A1F4C)
