@@ -599,15 +599,6 @@ Partial Public Class Form1
         'First we loop through every limb.
         'If the motors are all still in the same place as intended then stop the timer so that no more messages are sent.
 
-        If Motor7.CurrentPosition <> Motor7.IntendedPosition Then
-            ' AlarmTimer runs only while the base rotation motor is away from its target. It is
-            ' switched off, and digital channel 7 cleared, once the motor is there.
-            AlarmTimer.Enabled = True
-        Else
-            AlarmTimer.Enabled = False
-            ClearDigitalChannel(7)
-        End If
-
         ' The test is strict, so a motor snaps to its target once it is within 9 either side. That
         ' also covers steps that CInt rounded to zero.
         ToleranceRange = 10 'Once motor has reached this close to its destination stop driving it
@@ -691,6 +682,15 @@ Partial Public Class Form1
             Motor7.MovementsPerSample = 0
         Else
             Motor7.CurrentPosition = Motor7.CurrentPosition + Motor7.MovementsPerSample
+        End If
+
+        If Motor7.CurrentPosition <> Motor7.IntendedPosition Then
+            ' AlarmTimer runs only while the base rotation motor is away from its target. It is
+            ' switched off, and digital channel 7 cleared, once the motor is there.
+            AlarmTimer.Enabled = True
+        Else
+            AlarmTimer.Enabled = False
+            ClearDigitalChannel(7)
         End If
 
 

@@ -59,9 +59,13 @@ Public Class RuleTests
     Sub AlarmSoundsOnlyWhileTheBaseRotates()
         Dim Form = StartForm()
         Click(Form, "Button10")
-        Assert.DoesNotContain("SetDigitalChannel 7", Board.ToString())
-        Click(Form, "Button7")
+        Click(Form, "Button11")
+        Pump(Function() Not Member(Form, "RobotTimer").Enabled)
+        Dim Sounded = Told("DigitalChannel 7").Length
+        Dim Quiet = Now.AddSeconds(1.5)
+        Pump(Function() Now > Quiet)
         Dim Alarm = Told("DigitalChannel 7")
+        Assert.Equal(Sounded, Alarm.Length)
         Assert.True(Alarm.Count(Function(l) l.Contains("SetDigitalChannel 7")) > 3)
         Assert.Contains("ClearDigitalChannel 7", Alarm.Last())
     End Sub
