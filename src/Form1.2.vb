@@ -54,6 +54,7 @@ Partial Public Class Form1
         End If
         If (K1 ^ 2) + (K2 ^ 2) > 1 Then
             MsgBox("Impossible due to limited arm length!")
+            Exit Sub
         End If
         MsgBox("Motor 1=" & theta1 & " " & "Motor2=" & theta2 & " " & "Motor 3=" & Ang3Degree)
         Bottom = theta1

@@ -190,8 +190,8 @@ Public Class JobTests
         Pump(Function() Control(Form, "TextBox6").Text = Motors(0) AndAlso Control(Form, "TextBox4").Text = Motors(1) AndAlso Control(Form, "TextBox3").Text = Motors(2) AndAlso Control(Form, "TextBox1").Text = "101")
         Seen.Clear()
         Dim Bottom, Middle, Top As Integer
-        Record.Exception(Sub() Form.InverseKinematics(100, 0, Bottom, Middle, Top))
-        Assert.Contains("Impossible due to limited arm length!", Seen)
+        Form.InverseKinematics(100, 0, Bottom, Middle, Top)
+        Assert.Equal({"Impossible due to limited arm length!"}, Seen)
     End Sub
 
     <Fact>
