@@ -551,10 +551,12 @@ Err_Handler:
     Private Sub ForwardsMotor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ForwardsMotor.Click
         ' The value is a count of drive intervals used as DriveDistance, and BrickInterval is
         ' offered as the default.
-        MoveCar(CInt(InputBox("Enter Distance to travel forwards. Please note, this is in intervals, not bricks.", , BrickInterval)), "Forwards")
+        Dim Distance As String = InputBox("Enter Distance to travel forwards. Please note, this is in intervals, not bricks.", , BrickInterval)
+        If IsNumeric(Distance) Then MoveCar(CInt(Distance), "Forwards")
     End Sub
     Private Sub ReverseMotor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReverseMotor.Click
-        MoveCar(CInt(InputBox("Enter Distance to travel backwards. Please note, this is in intervals, not bricks.", , BrickInterval)), "Reverse")
+        Dim Distance As String = InputBox("Enter Distance to travel backwards. Please note, this is in intervals, not bricks.", , BrickInterval)
+        If IsNumeric(Distance) Then MoveCar(CInt(Distance), "Reverse")
     End Sub
     Private Sub StopMotor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopMotor.Click
         MoveCar(0, "Stop")
@@ -566,7 +568,11 @@ Err_Handler:
         ReloadButton.BackColor = Color.Empty
     End Sub
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        ValidateInput(CInt(TextBox13.Text), CInt(TextBox14.Text))
+        If IsNumeric(TextBox13.Text) And IsNumeric(TextBox14.Text) Then
+            ValidateInput(CInt(TextBox13.Text), CInt(TextBox14.Text))
+        Else
+            MsgBox("Please enter the wall's length and height as numbers of bricks")
+        End If
     End Sub
     ''' <summary>
     ''' Counts WaitingTime down once per tick. With WaitingTime 3, RobotMoving shows "Stopped" and

@@ -84,6 +84,13 @@ Public Class JobTests
         Board.GetStringBuilder().Clear()
         Click(Form, "StopMotor")
         Assert.Contains("SetDigitalChannel 8", Board.ToString())
+        ' A cancelled or unreadable distance drives nowhere.
+        Board.GetStringBuilder().Clear()
+        Answers.Enqueue("")
+        Click(Form, "ForwardsMotor")
+        Answers.Enqueue("far")
+        Click(Form, "ReverseMotor")
+        Assert.DoesNotContain("OutputAnalogChannel", Board.ToString())
     End Sub
 
     <Fact>
@@ -141,12 +148,12 @@ Public Class JobTests
     <Fact>
     Sub BuildRefusesBadWallsAndLaysAOneByOneWall()
         Dim Form = StartForm()
-        For Each Wall In {({"3", "4"}), ({"6", "1"}), ({"2", "3"})}
+        For Each Wall In {({"3", "4"}), ({"6", "1"}), ({"2", "3"}), ({"", "1"})}
             Control(Form, "TextBox13").Text = Wall(0)
             Control(Form, "TextBox14").Text = Wall(1)
             Click(Form, "Button4")
         Next
-        Assert.Equal({"I cannot build a wall higher than 3 bricks", "I cant build a wall that long. Please specify a value up to 5", "The wall must be more bricks long than high"}, Seen)
+        Assert.Equal({"I cannot build a wall higher than 3 bricks", "I cant build a wall that long. Please specify a value up to 5", "The wall must be more bricks long than high", "Please enter the wall's length and height as numbers of bricks"}, Seen)
         Assert.Empty(Arm())
         Control(Form, "TextBox13").Text = "1"
         Control(Form, "TextBox14").Text = "1"
