@@ -1,6 +1,7 @@
 Public Class Testing
     Dim temp As Integer
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        temp = 0
         Timer1.Enabled = True
         ' Application.DoEvents lets Timer1_Tick run on this same UI thread; otherwise temp never
         ' changes.

@@ -207,7 +207,11 @@ Public Class JobTests
         Dim Loops As New Testing
         Loops.Show()
         Click(Loops, "Button1")
-        Assert.Equal("loop ended", Seen.Single())
+        Dim Ticks = 0
+        AddHandler CType(Member(Loops, "Timer1"), Timer).Tick, Sub() Ticks += 1
+        Click(Loops, "Button1")
+        Assert.Equal(50, Ticks)
+        Assert.Equal({"loop ended", "loop ended"}, Seen)
     End Sub
 
     <Fact>
