@@ -707,7 +707,7 @@ Partial Public Class Form1
 
         ' Pause(2) is started before the timer is switched off, so wait() still holds its caller
         ' through the settle time.
-        If (Motor1.MovementsPerSample + Motor2.MovementsPerSample + Motor3.MovementsPerSample + Motor4.MovementsPerSample + Motor5.MovementsPerSample + Motor6.MovementsPerSample + Motor7.MovementsPerSample) = 0 Then
+        If (Math.Abs(Motor1.MovementsPerSample) + Math.Abs(Motor2.MovementsPerSample) + Math.Abs(Motor3.MovementsPerSample) + Math.Abs(Motor4.MovementsPerSample) + Math.Abs(Motor5.MovementsPerSample) + Math.Abs(Motor6.MovementsPerSample) + Math.Abs(Motor7.MovementsPerSample)) = 0 Then
 
             Pause(2)
             RobotTimer.Enabled = False
@@ -758,9 +758,9 @@ Partial Public Class Form1
                 For BricksMoved = 1 To BricksToLayThisRow
 
                     Progress.Text = "Row " & CStr(Row) & " Brick " & CStr(BricksMoved)
-                    ' This uses the current, already shortened length. Example: length 5 and
-                    ' height 3 show 14 at row 1, brick 1.
-                    Progress2.Text = WallLength - BricksMoved + ((WallHeight - Row) * (WallLength)) & " Bricks remaining"
+                    ' Each later row is one brick shorter than this one. Example: length 5 and
+                    ' height 3 show 4 + 4 + 3 = 11 at row 1, brick 1.
+                    Progress2.Text = WallLength - BricksMoved + ((WallHeight - Row) * (WallLength)) - ((WallHeight - Row) * (WallHeight - Row + 1) \ 2) & " Bricks remaining"
                     GetNextBrick()  ' Retrieves the brick and holds it for the pile, sets it down for the wall
 
                     ' The row number is the drop height, so rows above 6 reach LayBrick's height
@@ -770,7 +770,7 @@ Partial Public Class Form1
                     MoveCar(BrickInterval, "Forwards")               ' Moves car away from wall
 
                     Progress.Text = "Row " & CStr(Row) & " Brick " & CStr(BricksMoved)
-                    Progress2.Text = WallLength - BricksMoved + ((WallHeight - Row) * (WallLength)) & " Bricks remaining"
+                    Progress2.Text = WallLength - BricksMoved + ((WallHeight - Row) * (WallLength)) - ((WallHeight - Row) * (WallHeight - Row + 1) \ 2) & " Bricks remaining"
                 Next
                 ' The shorter length is used by every later row and by the remaining count.
                 WallLength = WallLength - 1
