@@ -7,28 +7,21 @@ Partial Public Class Form1
     ''' positions through Bottom, Middle and Top.
     ''' </summary>
     Sub InverseKinematics(ByVal DesiredDistance As Double, ByVal DesiredHeight As Double, ByRef Bottom As Integer, ByRef Middle As Integer, ByRef Top As Integer)
-        Dim L1, L2, L3, L4, theta1, theta2, T1a, P, M, Px, Py, K1 As Double
+        Dim L1, L2, L3, theta1, theta2, T1a, K1 As Double
         Dim T2a, K2, T3a, PI, EndEffectorAngle As Double
-        Dim Thetabig, Svsa, Pva, Ang3Degree As Double
+        Dim Ang3Degree As Double
         Dim R = 255
         L1 = 5.8
         L2 = 8.5 'Bottom of arm 256 at one end and 26 at the other
         L3 = 10.2
-        P = DesiredDistance
-        M = DesiredHeight
         ' At 270 degrees the cosine is about 0 and the sine is -1, so the top link hangs straight
         ' down and its length L3 is added back to the height in K2.
         EndEffectorAngle = 270
-        Px = P
-        Py = M
-        Svsa = L3
-        Pva = L2
-        Thetabig = EndEffectorAngle
         PI = 3.14159
         ' K1 and K2 scale the wrist target by twice L1. Example: distance 5.8 and height 0 give K1
         ' = 5.8 / 11.6 = 0.5 and K2 = (0 - 8.5 + 10.2) / 11.6, about 0.147.
-        K1 = (Px - (Svsa * Math.Cos((Thetabig * PI) / 180))) / (2 * L1)
-        K2 = (Py - Pva - (Svsa * Math.Sin((Thetabig * PI) / 180))) / (2 * L1)
+        K1 = (DesiredDistance - (L3 * Math.Cos((EndEffectorAngle * PI) / 180))) / (2 * L1)
+        K2 = (DesiredHeight - L2 - (L3 * Math.Sin((EndEffectorAngle * PI) / 180))) / (2 * L1)
         ' When K1 squared plus K2 squared is above 1 the target is out of reach and the square
         ' root argument is negative, so Math.Sqrt returns NaN; the arm length check below tests
         ' this same condition. For the example above, T2a = sqrt(1 / 0.2715 - 1), about 1.64.
@@ -43,7 +36,7 @@ Partial Public Class Form1
         theta2 = T1a - theta1
         ' T1a plus this wrist angle always equals EndEffectorAngle, which keeps the top link at
         ' 270 degrees.
-        Ang3Degree = Thetabig - T1a
+        Ang3Degree = EndEffectorAngle - T1a
         ' Converts degrees to a servo value centred on 127. VB Mod keeps the sign of the dividend,
         ' so the result lies between 0 and 254, and Int rounds down: -30.4 becomes 96.6, then 96.
         theta1 = Int(theta1 Mod 127 + 127)
