@@ -1,4 +1,3 @@
-Imports System.Object
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
     ''' <summary>
@@ -338,7 +337,6 @@ Err_Handler2:
     End Sub
     Private Sub ConnectToRobot(ByVal Connection As Boolean)
         On Error GoTo Err_Handler
-        Dim UserComPort As String
         Advice.Text = ""
         If Connection = True Then
             RoboticArmStatus.Text = "Attempting to connect to robotic arm"
@@ -379,7 +377,7 @@ Err_Handler:
     End Sub
     Private Sub ConnectToControllerBoard(ByVal Connection As Boolean)
         On Error GoTo Err_Handler
-        Dim UserComPort, ReturnCode, Response As Integer
+        Dim ReturnCode As Integer
         If Connection = True Then
             ControllerBoardStatus.Text = "Attempting to connect to Controller Board"
             ' Codes 0 to 3 count as connected, and any non-negative code starts sensor polling.
@@ -450,8 +448,6 @@ Err_Handler:
     Private Sub GetFuzzyValue(ByRef x As Integer, ByRef TemporaryFuzzyValue As SharedFunctions.FuzzyInputTable)
         ' This procedure passes value x (between 0 and 100) through a 
         'fuzzy logic engine, with 3 output memberships.
-        Dim LowerMemb, MidMemb, UpperMemb As Single
-        Dim IsThereABRick As Boolean
         'determine outcome for inputs
         If x < 20 Then
             'set lower membership to 1
@@ -485,8 +481,8 @@ Err_Handler:
     Private Sub CalculateFuzzyVoltage(ByVal DistanceRemaining As Integer, ByRef OutputVoltage As Integer)
         'function used to pass a value (between 0 and 100) through a fuzzy engine,
         'and receive a voltage in response to output at the motor
-        Dim x, y, SlowDistance, MedDistance, HighDistance As Integer
-        Dim NumerField, TopNumerField, BottomNumerField, OutputSpeed As Integer
+        Dim SlowDistance, MedDistance, HighDistance As Integer
+        Dim NumerField, BottomNumerField As Integer
         Dim FrontFuzzy, HeightFuzzy As SharedFunctions.FuzzyInputTable
         GetFuzzyValue(DistanceRemaining, HeightFuzzy)
         GetFuzzyValue(DistanceRemaining, FrontFuzzy)

@@ -1,5 +1,3 @@
-Imports System.IO.Ports
-Imports System.Threading
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -337,7 +335,6 @@ Partial Public Class Form1
     End Sub
 
     Public Sub GetNextBrick()   '                                                                                                         GETNEXTBRICK
-        Dim keypress1 As Integer
 
 
         ' The count runs down from 4: bricks 4 and 3 come from pile A, and bricks 2 and 1 from
@@ -414,7 +411,6 @@ Partial Public Class Form1
     End Sub
 
     Public Sub LayBrick(ByVal Height As Integer)               '                                       LAYBRICK 
-        Dim keypress1 As Integer
 
         ' Height is the wall row, from 1 to 6, and picks the drop pose with the same number.
         Select Case Height
