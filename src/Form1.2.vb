@@ -9,7 +9,7 @@ Partial Public Class Form1
         Dim L1, L2, L3, theta1, theta2, T1a, K1 As Double
         Dim T2a, K2, T3a, PI, EndEffectorAngle As Double
         Dim Ang3Degree As Double
-        Dim R = 255
+        Dim ServoRange = 255
         L1 = 5.8
         L2 = 8.5 'Bottom of arm 256 at one end and 26 at the other
         L3 = 10.2
@@ -41,7 +41,7 @@ Partial Public Class Form1
         theta1 = Int(theta1 Mod 127 + 127)
         theta2 = Int(theta2 Mod 127 + 127)
         Ang3Degree = Int(Ang3Degree Mod 127 + 127)
-        If Math.Abs(theta1) > R Or Math.Abs(theta2) > R Or Math.Abs(Ang3Degree) > R Then
+        If Math.Abs(theta1) > ServoRange Or Math.Abs(theta2) > ServoRange Or Math.Abs(Ang3Degree) > ServoRange Then
             MsgBox("Impossible due to limited servo range!")
         End If
         If (K1 ^ 2) + (K2 ^ 2) > 1 Then
@@ -483,23 +483,23 @@ Err_Handler:
         'and receive a voltage in response to output at the motor
         Dim SlowDistance, MedDistance, HighDistance As Integer
         Dim NumerField, BottomNumerField As Integer
-        Dim FrontFuzzy, HeightFuzzy As SharedFunctions.FuzzyInputTable
-        GetFuzzyValue(DistanceRemaining, HeightFuzzy)
-        GetFuzzyValue(DistanceRemaining, FrontFuzzy)
-        SpdSlow.Text = HeightFuzzy.LowerMembership
-        SpdMed.Text = HeightFuzzy.MiddleMembership
-        SpdFast.Text = HeightFuzzy.UpperMembership
-        DistClose.Text = FrontFuzzy.LowerMembership
-        DistMed.Text = FrontFuzzy.MiddleMembership
-        DistFar.Text = FrontFuzzy.UpperMembership
+        Dim DistanceFuzzy, SpeedFuzzy As SharedFunctions.FuzzyInputTable
+        GetFuzzyValue(DistanceRemaining, SpeedFuzzy)
+        GetFuzzyValue(DistanceRemaining, DistanceFuzzy)
+        SpdSlow.Text = SpeedFuzzy.LowerMembership
+        SpdMed.Text = SpeedFuzzy.MiddleMembership
+        SpdFast.Text = SpeedFuzzy.UpperMembership
+        DistClose.Text = DistanceFuzzy.LowerMembership
+        DistMed.Text = DistanceFuzzy.MiddleMembership
+        DistFar.Text = DistanceFuzzy.UpperMembership
         'determine the contribution to numerator from each fuzzy set, where the response
         'of the consequent is expressed as
         '                                      SlowSpeed=1/ VERY slow distance
         '                                       MedSpeed=50/MEDIUM distance
         '                                       FastSpeed=100/VERY close distance
-        SlowDistance = 60 * HeightFuzzy.LowerMembership
-        MedDistance = 40 * HeightFuzzy.MiddleMembership
-        HighDistance = 60 * HeightFuzzy.UpperMembership
+        SlowDistance = 60 * SpeedFuzzy.LowerMembership
+        MedDistance = 40 * SpeedFuzzy.MiddleMembership
+        HighDistance = 60 * SpeedFuzzy.UpperMembership
         NumerField = (SlowDistance * 1) + (MedDistance * 50) + (HighDistance * 100)
         BottomNumerField = 150
         ' Only an input of exactly zero forces 0 here; the divisor is always 150.

@@ -1,11 +1,11 @@
 Public Class Testing
-    Dim temp As Integer
+    Dim Ticks As Integer
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        temp = 0
+        Ticks = 0
         Timer1.Enabled = True
-        ' Application.DoEvents lets Timer1_Tick run on this same UI thread; otherwise temp never
+        ' Application.DoEvents lets Timer1_Tick run on this same UI thread; otherwise Ticks never
         ' changes.
-        While temp < 50
+        While Ticks < 50
             Application.DoEvents()
 
         End While
@@ -14,6 +14,6 @@ Public Class Testing
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        temp += 1
+        Ticks += 1
     End Sub
 End Class
